@@ -28,7 +28,7 @@ Public Class clsLicenseMenus
 		menus.MenuConnectTocurrent.Visible = (connection <> 3)
 	End Sub
 	Public Sub HideAllMenus()
-		menus.MenuVentFireDisable()
+		MenuVentFireDisable()
 		menus.MenuStrVentFireWhatIf.Visible = False
 	End Sub
 	Public Sub MenuDisableCopyPaste()

@@ -1,0 +1,3 @@
+Public Class frmMainForm
+
+End Class
