@@ -52,7 +52,10 @@ Public Class clsLicenseMenus
 	End Sub
 
 	Public Sub Apply(Optional LicenseChanged As Boolean = False)
-
+		EnableAll()
+		MenuEvaluationDisable()
+		MenuDisableCopyPaste()
+		HideAllMenus()
 	End Sub
 
 	'*** *** Not sure about these but copied from ct.usl.m_menus
