@@ -33,6 +33,8 @@ Partial Class frmMainForm
 		Me.MenuEditingCopy = New System.Windows.Forms.ToolStripMenuItem()
 		Me.MenuEditingPaste = New System.Windows.Forms.ToolStripMenuItem()
 		Me.MenuViewInformation = New System.Windows.Forms.ToolStripMenuItem()
+		Me.MenuEditWindow = New System.Windows.Forms.ToolStripMenuItem()
+		Me.DockPanel1 = New WeifenLuo.WinFormsUI.Docking.DockPanel()
 		Me.MenuStrip1.SuspendLayout()
 		Me.SuspendLayout()
 		'
@@ -104,12 +106,28 @@ Partial Class frmMainForm
 		'
 		'MenuViewInformation
 		'
+		Me.MenuViewInformation.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuEditWindow})
 		Me.MenuViewInformation.Name = "MenuViewInformation"
 		Me.MenuViewInformation.Text = "View Information"
+		'
+		'MenuEditWindow
+		'
+		Me.MenuEditWindow.Name = "MenuEditWindow"
+		Me.MenuEditWindow.Text = "Edit Window"
+		'
+		'DockPanel1
+		'
+		Me.DockPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+		Me.DockPanel1.Location = New System.Drawing.Point(0, 24)
+		Me.DockPanel1.Name = "DockPanel1"
+		Me.DockPanel1.Size = New System.Drawing.Size(1024, 616)
+		Me.DockPanel1.TabIndex = 1
+		Me.DockPanel1.Theme = New PlainDockTheme()
 		'
 		'frmMainForm
 		'
 		Me.ClientSize = New System.Drawing.Size(1024, 640)
+		Me.Controls.Add(Me.DockPanel1)
 		Me.Controls.Add(Me.MenuStrip1)
 		Me.MainMenuStrip = Me.MenuStrip1
 		Me.Name = "frmMainForm"
@@ -134,4 +152,6 @@ Partial Class frmMainForm
 	Friend WithEvents MenuEditingCopy As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents MenuEditingPaste As System.Windows.Forms.ToolStripMenuItem
 	Friend WithEvents MenuViewInformation As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents MenuEditWindow As System.Windows.Forms.ToolStripMenuItem
+	Friend WithEvents DockPanel1 As WeifenLuo.WinFormsUI.Docking.DockPanel
 End Class
