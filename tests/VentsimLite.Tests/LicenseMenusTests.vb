@@ -34,12 +34,13 @@ Public Class LicenseMenusTests
 	Public Sub EnableAllKeepsWhatTheEvaluationStateHides()
 		Using form As New frmMainForm()
 			Dim menus As New clsLicenseMenus(form)
+			Dim enabledByEnableAll = {form.MenuModelCalCulating, form.MenuMoreOptions, form.MenuEditing, form.MenuViewInformation}
 			menus.Apply()
-			For Each item In {form.MenuModelCalCulating, form.MenuMoreOptions, form.MenuEditing, form.MenuViewInformation}
+			For Each item In enabledByEnableAll
 				item.Enabled = False
 			Next
 			menus.EnableAll()
-			For Each item In {form.MenuModelCalCulating, form.MenuMoreOptions, form.MenuEditing, form.MenuViewInformation}
+			For Each item In enabledByEnableAll
 				Assert.True(item.Enabled, item.Name)
 			Next
 			Assert.False(form.MenuEditing.Available)
