@@ -3,7 +3,8 @@ Public Class EditToolWindow
     ''' <summary>
     ''' Hides instead of closing, so this instance can be shown again.
     ''' </summary>
-    Private Sub EditToolWindow_LostFocus(sender As Object, e As System.EventArgs) Handles MyBase.LostFocus
+    Private Sub EditToolWindow_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        e.Cancel = True
         Me.Hide()
     End Sub
 

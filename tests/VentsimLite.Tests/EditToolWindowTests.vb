@@ -1,7 +1,7 @@
 Public Class EditToolWindowTests
 
 	<Fact>
-	Public Sub EditWindowFloatsHidesOnLostFocusAndIsShownAgain()
+	Public Sub EditWindowFloatsHidesOnCloseAndIsShownAgain()
 		Using form As New frmMainForm()
 			form.Show()
 			form.MenuEditWindow.PerformClick()
@@ -13,14 +13,19 @@ Public Class EditToolWindowTests
 			form.Activate()
 			form.Focus()
 			Application.DoEvents()
+			Assert.False(window.IsHidden)
+
+			window.Close()
+			Application.DoEvents()
 			Assert.True(window.IsHidden)
+			Assert.False(window.IsDisposed())
 
 			form.MenuEditWindow.PerformClick()
 			Application.DoEvents()
 			Assert.Same(window, Assert.Single(form.DockPanel1.Contents))
 			Assert.False(window.IsHidden)
 
-			window.Close()
+			window.Dispose()
 			Application.DoEvents()
 			Assert.True(window.IsDisposed())
 			form.MenuEditWindow.PerformClick()
