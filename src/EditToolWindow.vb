@@ -8,7 +8,7 @@ Public Class EditToolWindow
         Me.Hide()
     End Sub
 
-    Public Function IsDisposed() As Boolean
+    Public Shadows Function IsDisposed() As Boolean
 		Return MyBase.IsDisposed
 	End Function
 End Class
